@@ -1,0 +1,9 @@
+''' <summary>
+''' FAQ window: short answers on using the main window.
+''' </summary>
+Public Class Form3
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Close()
+    End Sub
+End Class
