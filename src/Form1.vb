@@ -77,11 +77,11 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        ListBox1.Items.Add("Sync Started!")
-        ListBox1.SelectedIndex = "0"
-        If ListBox1.Text = "" Then
+        If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            ListBox1.Items.Add("Sync Started!")
+            ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
             ' "Sync Started!" was added last, so it sits at index Count - 1, which is stored in
             ' num. The loop walks the selected item from 0 and stops on that marker, so the marker
@@ -147,11 +147,11 @@ Public Class Form1
     ''' Same steps as Button3_Click. Keep all three sync handlers in step.
     ''' </summary>
     Private Sub SychronizeListedDirectoriesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SychronizeListedDirectoriesToolStripMenuItem.Click
-        ListBox1.Items.Add("Sync Started!")
-        ListBox1.SelectedIndex = "0"
-        If ListBox1.Text = "" Then
+        If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            ListBox1.Items.Add("Sync Started!")
+            ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
             Do Until ListBox1.SelectedIndex = num.Text
                 Try
@@ -226,11 +226,11 @@ Public Class Form1
     ''' Same steps as Button3_Click, run from the tray menu while the window may be hidden.
     ''' </summary>
     Private Sub SyncNowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncNowToolStripMenuItem.Click
-        ListBox1.Items.Add("Sync Started!")
-        ListBox1.SelectedIndex = "0"
-        If ListBox1.Text = "" Then
+        If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            ListBox1.Items.Add("Sync Started!")
+            ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
             Do Until ListBox1.SelectedIndex = num.Text
                 Try
