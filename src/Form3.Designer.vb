@@ -16,6 +16,7 @@ Partial Class Form3
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(420, 260)
+        Me.TextBox1.TabIndex = 1
         Me.TextBox1.Text = "Where is my list of folders kept?" & Global.Microsoft.VisualBasic.vbCrLf & _
             "In directories.txt, in the folder the program is started from. Add Directory and Remove Selected from List rewrite it." & Global.Microsoft.VisualBasic.vbCrLf & Global.Microsoft.VisualBasic.vbCrLf & _
             "Where are my folders backed up to?" & Global.Microsoft.VisualBasic.vbCrLf & _
@@ -32,6 +33,7 @@ Partial Class Form3
         Me.Button1.Location = New System.Drawing.Point(357, 280)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 0
         Me.Button1.Text = "OK"
         Me.Button1.UseVisualStyleBackColor = True
         '
