@@ -1,7 +1,5 @@
 Imports Easy_Backup_Wizard_1._0
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Drives Form1 as the program starts it (My.Forms.Form1), each test in its own working directory.
 ''' </summary>
@@ -74,7 +72,7 @@ Public Class FormTests
         Do Until t Is GetType(Form)
             For Each field In t.GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly)
                 Dim value = TryCast(field.GetValue(box), String)
-                If field.FieldType Is GetType(String) AndAlso value IsNot Nothing AndAlso value <> box.Text Then Return value
+                If value IsNot Nothing AndAlso value <> box.Text Then Return value
             Next
             t = t.BaseType
         Loop
