@@ -10,8 +10,9 @@ Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
-            FolderBrowserDialog1.ShowDialog()
-            TextBox2.Text = FolderBrowserDialog1.SelectedPath
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+                TextBox2.Text = FolderBrowserDialog1.SelectedPath
+            End If
         Catch
         End Try
     End Sub
@@ -30,7 +31,8 @@ Public Class Form1
                 Next
                 W.Close()
                 TextBox2.Text = ""
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
             End If
     End Sub
@@ -45,16 +47,17 @@ Public Class Form1
             Next
             W.Close()
 
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        FolderBrowserDialog2.ShowDialog()
-        My.Settings.location = FolderBrowserDialog2.SelectedPath
-        My.Settings.Save()
-        TextBox1.Text = My.Settings.location
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then
+            My.Settings.location = FolderBrowserDialog2.SelectedPath
+            My.Settings.Save()
+            TextBox1.Text = My.Settings.location
+        End If
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -80,6 +83,7 @@ Public Class Form1
         If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
             ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
@@ -100,6 +104,8 @@ Public Class Form1
 
                     End If
                 Catch ex As Exception
+                    failed = True
+                    MsgBox("Could not back up " & ListBox1.Text & ": " & ex.Message)
                 End Try
 
                 ListBox1.SelectedIndex += 1
@@ -109,7 +115,7 @@ Public Class Form1
             ListBox1.Items.Remove("Sync Started!")
             ' The indexes follow ComboBox1's item order: alert, shut down, log off, lock. Change
             ' the items and these branches together.
-            If ComboBox1.SelectedIndex = 0 Then
+            If ComboBox1.SelectedIndex = 0 And Not failed Then
                 MsgBox("Done! Successfully Backed Up/Synced your specified folders.")
             ElseIf ComboBox1.SelectedIndex = 1 Then
                 ' -t 10 waits ten seconds before shutting down.
@@ -136,6 +142,7 @@ Public Class Form1
         End If
         My.Settings.location = ""
         My.Settings.Save()
+        ListBox1.Items.Clear()
         MsgBox("You settings are cleared. No files are ereased, just the configurations.")
     End Sub
 
@@ -150,6 +157,7 @@ Public Class Form1
         If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
             ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
@@ -164,12 +172,14 @@ Public Class Form1
 
                     End If
                 Catch ex As Exception
+                    failed = True
+                    MsgBox("Could not back up " & ListBox1.Text & ": " & ex.Message)
                 End Try
 
                 ListBox1.SelectedIndex += 1
             Loop
             ListBox1.Items.Remove("Sync Started!")
-            If ComboBox1.SelectedIndex = 0 Then
+            If ComboBox1.SelectedIndex = 0 And Not failed Then
                 MsgBox("Done! Successfully Backed Up/Synced your specified folders.")
             ElseIf ComboBox1.SelectedIndex = 1 Then
                 Shell("shutdown -s -t 10")
@@ -184,10 +194,11 @@ Public Class Form1
     End Sub
 
     Private Sub SetBackupFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetBackupFolderToolStripMenuItem.Click
-        FolderBrowserDialog2.ShowDialog()
-        My.Settings.location = FolderBrowserDialog2.SelectedPath
-        My.Settings.Save()
-        TextBox1.Text = My.Settings.location
+        If FolderBrowserDialog2.ShowDialog() = DialogResult.OK Then
+            My.Settings.location = FolderBrowserDialog2.SelectedPath
+            My.Settings.Save()
+            TextBox1.Text = My.Settings.location
+        End If
     End Sub
 
     Private Sub OpenBackupFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenBackupFolderToolStripMenuItem.Click
@@ -229,6 +240,7 @@ Public Class Form1
         If ListBox1.Items.Count = 0 Then
             MsgBox("You must add a backup directory!")
         Else
+            Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
             ListBox1.SelectedIndex = "0"
             num.Text = ListBox1.Items.Count - 1
@@ -243,12 +255,14 @@ Public Class Form1
 
                     End If
                 Catch ex As Exception
+                    failed = True
+                    MsgBox("Could not back up " & ListBox1.Text & ": " & ex.Message)
                 End Try
 
                 ListBox1.SelectedIndex += 1
             Loop
             ListBox1.Items.Remove("Sync Started!")
-            If ComboBox1.SelectedIndex = 0 Then
+            If ComboBox1.SelectedIndex = 0 And Not failed Then
                 MsgBox("Done! Successfully Backed Up/Synced your specified folders.")
             ElseIf ComboBox1.SelectedIndex = 1 Then
                 Shell("shutdown -s -t 10")

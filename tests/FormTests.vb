@@ -131,6 +131,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub EachSyncReportsAFailedCopyInsteadOfSuccess()
+        Settings.location = Folder("backup")
+        Dim missing = Path.Combine(work, "missing")
+        File.WriteAllLines("directories.txt", {missing})
+        Dim form = Start()
+        For Each click In New Action() {AddressOf form.Button3.PerformClick, AddressOf form.SychronizeListedDirectoriesToolStripMenuItem.PerformClick, AddressOf form.SyncNowToolStripMenuItem.PerformClick}
+            Assert.StartsWith("Could not back up " & missing & ": ", Message(Modal(click)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SyncOfAnEmptyListWarns()
         Settings.location = Folder("backup")
         Dim form = Start()
@@ -153,6 +164,9 @@ Public Class FormTests
     <Fact>
     Public Sub BrowsePutsTheChosenFolderInTheBox()
         Dim form = Start()
+        form.TextBox2.Text = "/data/typed"
+        Assert.NotNull(Modal(AddressOf form.Button4.PerformClick))
+        Assert.Equal("/data/typed", form.TextBox2.Text)
         form.FolderBrowserDialog1.SelectedPath = Folder("one")
         Assert.NotNull(Modal(AddressOf form.Button4.PerformClick, DialogResult.OK))
         Assert.Equal(Path.Combine(work, "one"), form.TextBox2.Text)
@@ -181,8 +195,13 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub ButtonAndMenuSaveTheBackupFolder()
+    Public Sub ButtonAndMenuSaveTheBackupFolderUnlessCancelled()
+        Settings.location = Folder("saved")
         Dim form = Start()
+        Modal(AddressOf form.Button1.PerformClick)
+        Assert.Equal(Path.Combine(work, "saved"), Settings.location)
+        Modal(AddressOf form.SetBackupFolderToolStripMenuItem.PerformClick)
+        Assert.Equal(Path.Combine(work, "saved"), Settings.location)
         form.FolderBrowserDialog2.SelectedPath = Folder("first")
         Modal(AddressOf form.Button1.PerformClick, DialogResult.OK)
         Assert.Equal(Path.Combine(work, "first"), Settings.location)
