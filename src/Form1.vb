@@ -85,7 +85,7 @@ Public Class Form1
         Else
             Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
-            ListBox1.SelectedIndex = "0"
+            ListBox1.SelectedIndex = 0
             num.Text = ListBox1.Items.Count - 1
             ' "Sync Started!" was added last, so it sits at index Count - 1, which is stored in
             ' num. The loop walks the selected item from 0 and stops on that marker, so the marker
@@ -159,7 +159,7 @@ Public Class Form1
         Else
             Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
-            ListBox1.SelectedIndex = "0"
+            ListBox1.SelectedIndex = 0
             num.Text = ListBox1.Items.Count - 1
             Do Until ListBox1.SelectedIndex = num.Text
                 Try
@@ -242,7 +242,7 @@ Public Class Form1
         Else
             Dim failed As Boolean = False
             ListBox1.Items.Add("Sync Started!")
-            ListBox1.SelectedIndex = "0"
+            ListBox1.SelectedIndex = 0
             num.Text = ListBox1.Items.Count - 1
             Do Until ListBox1.SelectedIndex = num.Text
                 Try
